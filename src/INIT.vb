@@ -27,7 +27,7 @@ Public Class INIT
         Try
             proxy.echoIC()
             lbConnect.Text = "Connesso"
-        Catch ex As Exception
+        Catch ex As System.Exception
             MsgBox("Errore di Connessione", MsgBoxStyle.Critical, "Connect")
             lbConnect.Text = "Non Connesso"
         End Try

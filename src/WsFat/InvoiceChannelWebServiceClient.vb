@@ -85,7 +85,7 @@ Namespace WsFat
             Dim retVal As FatElettronica.WsFat.getStatoByUidResponse = CType(Me,FatElettronica.WsFat.InvoiceChannelWebService).getStatoByUid(inValue)
             ' Reference-typed results are Nothing when the reply carries no return element, so
             ' callers must check before dereferencing.
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         ''' <summary>
@@ -106,7 +106,7 @@ Namespace WsFat
             inValue.arg0 = arg0
             inValue.arg1 = arg1
             Dim retVal As FatElettronica.WsFat.getFatturaByUidResponse = CType(Me,FatElettronica.WsFat.InvoiceChannelWebService).getFatturaByUid(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -123,7 +123,7 @@ Namespace WsFat
             inValue.arg0 = arg0
             inValue.arg1 = arg1
             Dim retVal As FatElettronica.WsFat.getMetadatiByUidResponse = CType(Me,FatElettronica.WsFat.InvoiceChannelWebService).getMetadatiByUid(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -140,7 +140,7 @@ Namespace WsFat
             inValue.arg0 = arg0
             inValue.arg1 = arg1
             Dim retVal As FatElettronica.WsFat.getAllegatiByUidResponse = CType(Me,FatElettronica.WsFat.InvoiceChannelWebService).getAllegatiByUid(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -157,7 +157,7 @@ Namespace WsFat
             inValue.arg0 = arg0
             inValue.arg1 = arg1
             Dim retVal As FatElettronica.WsFat.getFatturaByUidSdIResponse = CType(Me,FatElettronica.WsFat.InvoiceChannelWebService).getFatturaByUidSdI(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -177,7 +177,7 @@ Namespace WsFat
             inValue.arg3 = arg3
             inValue.arg4 = arg4
             Dim retVal As FatElettronica.WsFat.getListaFattureCPResponse = CType(Me,FatElettronica.WsFat.InvoiceChannelWebService).getListaFattureCP(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -197,7 +197,7 @@ Namespace WsFat
             inValue.start = start
             inValue.length = length
             Dim retVal As FatElettronica.WsFat.getListaFattureCAResponse = CType(Me,FatElettronica.WsFat.InvoiceChannelWebService).getListaFattureCA(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -212,7 +212,7 @@ Namespace WsFat
             Dim inValue As FatElettronica.WsFat.getFatturaPDFByUidRequest = New FatElettronica.WsFat.getFatturaPDFByUidRequest()
             inValue.arg0 = arg0
             Dim retVal As FatElettronica.WsFat.getFatturaPDFByUidResponse = CType(Me,FatElettronica.WsFat.InvoiceChannelWebService).getFatturaPDFByUid(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -232,7 +232,7 @@ Namespace WsFat
             inValue.arg3 = arg3
             inValue.arg4 = arg4
             Dim retVal As FatElettronica.WsFat.getSoggettoProduttoreListResponse = CType(Me,FatElettronica.WsFat.InvoiceChannelWebService).getSoggettoProduttoreList(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -244,7 +244,7 @@ Namespace WsFat
             Dim inValue As FatElettronica.WsFat.getFlussoListRequest = New FatElettronica.WsFat.getFlussoListRequest()
             inValue.arg0 = arg0
             Dim retVal As FatElettronica.WsFat.getFlussoListResponse = CType(Me,FatElettronica.WsFat.InvoiceChannelWebService).getFlussoList(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -260,7 +260,7 @@ Namespace WsFat
             Dim inValue As FatElettronica.WsFat.setSoggettoProduttoreRequest = New FatElettronica.WsFat.setSoggettoProduttoreRequest()
             inValue.arg0 = arg0
             Dim retVal As FatElettronica.WsFat.setSoggettoProduttoreResponse = CType(Me,FatElettronica.WsFat.InvoiceChannelWebService).setSoggettoProduttore(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -275,7 +275,7 @@ Namespace WsFat
             Dim inValue As FatElettronica.WsFat.setGruppoRequest = New FatElettronica.WsFat.setGruppoRequest()
             inValue.arg0 = arg0
             Dim retVal As FatElettronica.WsFat.setGruppoResponse = CType(Me,FatElettronica.WsFat.InvoiceChannelWebService).setGruppo(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -290,7 +290,7 @@ Namespace WsFat
             Dim inValue As FatElettronica.WsFat.setUserExtRequest = New FatElettronica.WsFat.setUserExtRequest()
             inValue.arg0 = arg0
             Dim retVal As FatElettronica.WsFat.setUserExtResponse = CType(Me,FatElettronica.WsFat.InvoiceChannelWebService).setUserExt(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -305,7 +305,7 @@ Namespace WsFat
             Dim inValue As FatElettronica.WsFat.setUserRequest = New FatElettronica.WsFat.setUserRequest()
             inValue.arg0 = arg0
             Dim retVal As FatElettronica.WsFat.setUserResponse = CType(Me,FatElettronica.WsFat.InvoiceChannelWebService).setUser(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -317,7 +317,7 @@ Namespace WsFat
             Dim inValue As FatElettronica.WsFat.getGruppoListRequest = New FatElettronica.WsFat.getGruppoListRequest()
             inValue.arg0 = arg0
             Dim retVal As FatElettronica.WsFat.getGruppoListResponse = CType(Me,FatElettronica.WsFat.InvoiceChannelWebService).getGruppoList(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -329,7 +329,7 @@ Namespace WsFat
             Dim inValue As FatElettronica.WsFat.getPersonaListRequest = New FatElettronica.WsFat.getPersonaListRequest()
             inValue.arg0 = arg0
             Dim retVal As FatElettronica.WsFat.getPersonaListResponse = CType(Me,FatElettronica.WsFat.InvoiceChannelWebService).getPersonaList(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -347,7 +347,7 @@ Namespace WsFat
             inValue.arg1 = arg1
             inValue.arg2 = arg2
             Dim retVal As FatElettronica.WsFat.setControlliFlussoResponse = CType(Me,FatElettronica.WsFat.InvoiceChannelWebService).setControlliFlusso(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -363,7 +363,7 @@ Namespace WsFat
             inValue.arg0 = arg0
             inValue.arg1 = arg1
             Dim retVal As FatElettronica.WsFat.setSPConsPropertiesResponse = CType(Me,FatElettronica.WsFat.InvoiceChannelWebService).setSPConsProperties(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -378,7 +378,7 @@ Namespace WsFat
             Dim inValue As FatElettronica.WsFat.setFlussoRequest = New FatElettronica.WsFat.setFlussoRequest()
             inValue.arg0 = arg0
             Dim retVal As FatElettronica.WsFat.setFlussoResponse = CType(Me,FatElettronica.WsFat.InvoiceChannelWebService).setFlusso(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -394,7 +394,7 @@ Namespace WsFat
             inValue.arg0 = arg0
             inValue.arg1 = arg1
             Dim retVal As FatElettronica.WsFat.setFlussoWithRepositoryResponse = CType(Me,FatElettronica.WsFat.InvoiceChannelWebService).setFlussoWithRepository(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         ''' <summary>
@@ -420,7 +420,7 @@ Namespace WsFat
             inValue.arg1 = arg1
             inValue.arg2 = arg2
             Dim retVal As FatElettronica.WsFat.getStatoResponse = CType(Me,FatElettronica.WsFat.InvoiceChannelWebService).getStato(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -438,7 +438,7 @@ Namespace WsFat
             inValue.arg2 = arg2
             inValue.arg3 = arg3
             Dim retVal As FatElettronica.WsFat.getFatturaResponse = CType(Me,FatElettronica.WsFat.InvoiceChannelWebService).getFattura(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -456,7 +456,7 @@ Namespace WsFat
             inValue.arg1 = arg1
             inValue.arg2 = arg2
             Dim retVal As FatElettronica.WsFat.getMessaggiSogeiResponse = CType(Me,FatElettronica.WsFat.InvoiceChannelWebService).getMessaggiSogei(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -470,7 +470,7 @@ Namespace WsFat
         Public Function getFattureDaProtocollare() As FatElettronica.WsFat.objProtocollazioneFattura()
             Dim inValue As FatElettronica.WsFat.getFattureDaProtocollareRequest = New FatElettronica.WsFat.getFattureDaProtocollareRequest()
             Dim retVal As FatElettronica.WsFat.getFattureDaProtocollareResponse = CType(Me,FatElettronica.WsFat.InvoiceChannelWebService).getFattureDaProtocollare(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -484,7 +484,7 @@ Namespace WsFat
         Public Function getFattureAttesaEsitoProtocollo() As FatElettronica.WsFat.objProtocollazioneFattura()
             Dim inValue As FatElettronica.WsFat.getFattureAttesaEsitoProtocolloRequest = New FatElettronica.WsFat.getFattureAttesaEsitoProtocolloRequest()
             Dim retVal As FatElettronica.WsFat.getFattureAttesaEsitoProtocolloResponse = CType(Me,FatElettronica.WsFat.InvoiceChannelWebService).getFattureAttesaEsitoProtocollo(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -498,7 +498,7 @@ Namespace WsFat
         Public Function getFattureApprovateRifiutate() As FatElettronica.WsFat.objProtocollazioneFattura()
             Dim inValue As FatElettronica.WsFat.getFattureApprovateRifiutateRequest = New FatElettronica.WsFat.getFattureApprovateRifiutateRequest()
             Dim retVal As FatElettronica.WsFat.getFattureApprovateRifiutateResponse = CType(Me,FatElettronica.WsFat.InvoiceChannelWebService).getFattureApprovateRifiutate(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -575,7 +575,7 @@ Namespace WsFat
             Dim inValue As FatElettronica.WsFat.getMessaggiSogeiByUidRequest = New FatElettronica.WsFat.getMessaggiSogeiByUidRequest()
             inValue.arg0 = arg0
             Dim retVal As FatElettronica.WsFat.getMessaggiSogeiByUidResponse = CType(Me,FatElettronica.WsFat.InvoiceChannelWebService).getMessaggiSogeiByUid(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -594,7 +594,7 @@ Namespace WsFat
             inValue.arg1 = arg1
             inValue.arg2 = arg2
             Dim retVal As FatElettronica.WsFat.pushSynchronousRemoteItemInvDataResponse = CType(Me,FatElettronica.WsFat.InvoiceChannelWebService).pushSynchronousRemoteItemInvData(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -612,7 +612,7 @@ Namespace WsFat
             inValue.arg1 = arg1
             inValue.arg2 = arg2
             Dim retVal As FatElettronica.WsFat.pushSynchronousRemoteItemIVAResponse = CType(Me,FatElettronica.WsFat.InvoiceChannelWebService).pushSynchronousRemoteItemIVA(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -630,7 +630,7 @@ Namespace WsFat
             inValue.arg1 = arg1
             inValue.arg2 = arg2
             Dim retVal As FatElettronica.WsFat.pushSynchronousRemoteItemResponse = CType(Me,FatElettronica.WsFat.InvoiceChannelWebService).pushSynchronousRemoteItem(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -647,7 +647,7 @@ Namespace WsFat
             inValue.arg0 = arg0
             inValue.arg1 = arg1
             Dim retVal As FatElettronica.WsFat.approvaFatturaCPResponse = CType(Me,FatElettronica.WsFat.InvoiceChannelWebService).approvaFatturaCP(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -664,7 +664,7 @@ Namespace WsFat
             inValue.arg0 = arg0
             inValue.arg1 = arg1
             Dim retVal As FatElettronica.WsFat.rifiutaFatturaCPResponse = CType(Me,FatElettronica.WsFat.InvoiceChannelWebService).rifiutaFatturaCP(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -678,7 +678,7 @@ Namespace WsFat
         Public Function getRicezioneFattureInErrore() As FatElettronica.WsFat.objProcessoRicezioneInErrore()
             Dim inValue As FatElettronica.WsFat.getRicezioneFattureInErroreRequest = New FatElettronica.WsFat.getRicezioneFattureInErroreRequest()
             Dim retVal As FatElettronica.WsFat.getRicezioneFattureInErroreResponse = CType(Me,FatElettronica.WsFat.InvoiceChannelWebService).getRicezioneFattureInErrore(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -694,7 +694,7 @@ Namespace WsFat
             Dim inValue As FatElettronica.WsFat.disconosciFatturaRequest = New FatElettronica.WsFat.disconosciFatturaRequest()
             inValue.processId = processId
             Dim retVal As FatElettronica.WsFat.disconosciFatturaResponse = CType(Me,FatElettronica.WsFat.InvoiceChannelWebService).disconosciFattura(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -710,7 +710,7 @@ Namespace WsFat
             inValue.processId = processId
             inValue.id = id
             Dim retVal As FatElettronica.WsFat.getListaFattureDisconosciuteResponse = CType(Me,FatElettronica.WsFat.InvoiceChannelWebService).getListaFattureDisconosciute(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -726,7 +726,7 @@ Namespace WsFat
             inValue.id = id
             inValue.noteApprovazione = noteApprovazione
             Dim retVal As FatElettronica.WsFat.rifiutaFatturaDisconosciutaResponse = CType(Me,FatElettronica.WsFat.InvoiceChannelWebService).rifiutaFatturaDisconosciuta(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -746,7 +746,7 @@ Namespace WsFat
             inValue.arg3 = arg3
             inValue.arg4 = arg4
             Dim retVal As FatElettronica.WsFat.getListaFattureResponse = CType(Me,FatElettronica.WsFat.InvoiceChannelWebService).getListaFatture(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -763,7 +763,7 @@ Namespace WsFat
             inValue.arg0 = arg0
             inValue.arg1 = arg1
             Dim retVal As FatElettronica.WsFat.getAccountingResponse = CType(Me,FatElettronica.WsFat.InvoiceChannelWebService).getAccounting(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -786,7 +786,7 @@ Namespace WsFat
             inValue.inizio = inizio
             inValue.fine = fine
             Dim retVal As FatElettronica.WsFat.exportInvoiceResponse = CType(Me,FatElettronica.WsFat.InvoiceChannelWebService).exportInvoice(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -801,7 +801,7 @@ Namespace WsFat
             Dim inValue As FatElettronica.WsFat.getProcessStatusRequest = New FatElettronica.WsFat.getProcessStatusRequest()
             inValue.pid = pid
             Dim retVal As FatElettronica.WsFat.getProcessStatusResponse = CType(Me,FatElettronica.WsFat.InvoiceChannelWebService).getProcessStatus(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -817,7 +817,7 @@ Namespace WsFat
             Dim inValue As FatElettronica.WsFat.downloadFromPIDRequest = New FatElettronica.WsFat.downloadFromPIDRequest()
             inValue.pid = pid
             Dim retVal As FatElettronica.WsFat.downloadFromPIDResponse = CType(Me,FatElettronica.WsFat.InvoiceChannelWebService).downloadFromPID(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -834,7 +834,7 @@ Namespace WsFat
             inValue.aliasSp = aliasSp
             inValue.uids = uids
             Dim retVal As FatElettronica.WsFat.deleteInvoiceResponse = CType(Me,FatElettronica.WsFat.InvoiceChannelWebService).deleteInvoice(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
     End Class
 End Namespace

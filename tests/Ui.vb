@@ -1,0 +1,81 @@
+Imports System.Threading
+
+' Runs each test body as the program's own UI thread runs it: a thread of its own with the Windows
+' Forms synchronization context, so that BackgroundWorker events come back to the forms' thread and
+' My.Forms' default instances are fresh for every test.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+Module Ui
+    Public Sub Run(body As Action)
+        Dim errore As Exception = Nothing
+        Dim t As New Thread(Sub()
+                                Try
+                                    SynchronizationContext.SetSynchronizationContext(New WindowsFormsSynchronizationContext())
+                                    body()
+                                Catch ex As Exception
+                                    errore = ex
+                                End Try
+                            End Sub)
+        t.SetApartmentState(ApartmentState.STA)
+        t.Start()
+        t.Join()
+        If errore IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(errore).Throw()
+    End Sub
+
+    ''' <summary>Lets queued window messages and posted callbacks run until the condition holds.</summary>
+    Public Sub Attendi(condizione As Func(Of Boolean), Optional secondi As Integer = 60)
+        Dim limite = Now.AddSeconds(secondi)
+        While Not condizione() AndAlso Now < limite
+            Application.DoEvents()
+            Thread.Sleep(20)
+        End While
+    End Sub
+
+    ''' <summary>Calls a form's private member, as the event it handles would.</summary>
+    Public Function Chiama(oggetto As Object, nome As String, ParamArray args() As Object) As Object
+        Dim m = oggetto.GetType().GetMethod(nome, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public)
+        Try
+            Return m.Invoke(oggetto, args)
+        Catch ex As Reflection.TargetInvocationException
+            Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(ex.InnerException).Throw()
+            Return Nothing
+        End Try
+    End Function
+
+    ''' <summary>Writes configurazione.txt (company code, common folder) where the program reads it.</summary>
+    Public Sub Configura(azienda As String, cartella As String, config As String)
+        Directory.CreateDirectory(cartella)
+        File.WriteAllText(Path.Combine(Application.LocalUserAppDataPath, "configurazione.txt"), azienda & vbCrLf & cartella & vbCrLf)
+        FatElettronica.My.MySettings.Default.config = config
+    End Sub
+End Module
+
+''' <summary>
+''' Answers the message boxes that the program opens on the test's thread, as a user would, and
+''' keeps their texts.
+''' </summary>
+Public Class Risponditore
+    Implements IDisposable
+
+    Public ReadOnly Testi As New List(Of String)
+    Public Risposta As DialogResult = DialogResult.OK
+    Private ReadOnly timer As New Windows.Forms.Timer With {.Interval = 100}
+
+    Public Sub New()
+        AddHandler timer.Tick, AddressOf Rispondi
+        timer.Start()
+    End Sub
+
+    Private Sub Rispondi(sender As Object, e As EventArgs)
+        For Each f In Application.OpenForms.Cast(Of Form)().ToList()
+            If f.GetType().Name = "MessageBoxForm" AndAlso f.Visible Then
+                Testi.Add(CStr(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(f)))
+                f.DialogResult = Risposta
+            End If
+        Next
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        timer.Dispose()
+    End Sub
+End Class
