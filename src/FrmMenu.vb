@@ -291,6 +291,7 @@ Public Class FrmMenu
 
         Dim endpointAddress As New System.ServiceModel.EndpointAddress(v_endpoint)
         proxy = New WsFat.InvoiceChannelWebServiceClient(basicHttpBinding, endpointAddress)
+        proxy.Endpoint.Behaviors.Add(New WsFat.ContestoMono)
         proxy.ClientCredentials.UserName.UserName = ws_azienda.trim() & v_utente.trim()
         proxy.ClientCredentials.UserName.Password = v_password.trim
 
@@ -308,6 +309,7 @@ Public Class FrmMenu
             MsgBox("Errore di Connessione" & vbCr & ex.Message, MsgBoxStyle.Critical, "Connect")
             ToolStripStatusLabel2.Text = " Non Connesso"
             ToolStripStatusLabel3.Image = My.Resources.Pallino_rosso
+            Exit Sub
         End Try
 
         ' One fixed producer value builds both aliases locally instead of asking the service.

@@ -353,7 +353,7 @@ Public Class FrmStatoFt
                 risultato = False
             End Try
 
-            If risultato Then
+            If risultato AndAlso lista_allegati IsNot Nothing Then
                 For r As Object = 0 To lista_allegati.Count - 1
                     Dim percorso_allegato As String = PercorsoTemp(lista_allegati(r).nomefile)
                     If percorso_allegato Is Nothing Then Continue For

@@ -1,24 +1,50 @@
 Imports System.Threading
 
-' Runs each test body as the program's own UI thread runs it: a thread of its own with the Windows
-' Forms synchronization context, so that BackgroundWorker events come back to the forms' thread and
-' My.Forms' default instances are fresh for every test.
+' Runs the test bodies as the program's own UI thread runs its code: one thread with a message loop
+' and the Windows Forms synchronization context, so that BackgroundWorker events come back to the
+' forms' thread and modal dialogs run as they do in the program.
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 Module Ui
-    Public Sub Run(body As Action)
-        Dim errore As Exception = Nothing
+    ''' <summary>What the program handed to the system to open, one path a line (see apri/xdg-open).</summary>
+    Public ReadOnly Aperti As String = Path.Combine(Path.GetTempPath(), "fe_aperti.txt")
+    Private contesto As SynchronizationContext
+
+    Sub New()
+        Environment.SetEnvironmentVariable("PATH", Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "apri") & ":" & Environment.GetEnvironmentVariable("PATH"))
+        Environment.SetEnvironmentVariable("FE_APERTI", Aperti)
+        Dim pronto As New ManualResetEvent(False)
+        Dim ctx As SynchronizationContext = Nothing
         Dim t As New Thread(Sub()
                                 Try
-                                    SynchronizationContext.SetSynchronizationContext(New WindowsFormsSynchronizationContext())
-                                    body()
-                                Catch ex As Exception
-                                    errore = ex
+                                    ctx = New WindowsFormsSynchronizationContext()
+                                    SynchronizationContext.SetSynchronizationContext(ctx)
+                                Finally
+                                    pronto.Set()
                                 End Try
+                                Application.Run()
                             End Sub)
+        t.IsBackground = True
         t.SetApartmentState(ApartmentState.STA)
         t.Start()
-        t.Join()
+        pronto.WaitOne()
+        contesto = ctx
+    End Sub
+
+    ''' <summary>Runs the body on the UI thread, then closes the forms it left open.</summary>
+    Public Sub Run(body As Action)
+        Dim errore As Exception = Nothing
+        contesto.Send(Sub()
+                          Try
+                              body()
+                          Catch ex As Exception
+                              errore = ex
+                          Finally
+                              For Each f In Application.OpenForms.Cast(Of Form)().ToList()
+                                  f.Dispose()
+                              Next
+                          End Try
+                      End Sub, Nothing)
         If errore IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(errore).Throw()
     End Sub
 
