@@ -11,6 +11,7 @@ Public Class ServizioTests
         Dim frm = FatElettronica.My.MyProject.Forms.FrmMenu
         frm.Show()
         frm.ConnettiToolStripMenuItem.DropDownItems(0).PerformClick()
+        Application.DoEvents()
         Return frm
     End Function
 
