@@ -107,4 +107,28 @@ Public Class StatoFattureTests
         Assert.Equal("2026-12-04", legale.Last())
     End Sub
 
+    <Fact>
+    Public Sub IlPdfDellaFatturaConISuoiAllegati()
+        Dim temp = Path.GetTempPath()
+        For Each f In {"IT05555555555_00R02.html", "IT05555555555_00R02.pdf", "DDT_8841.txt"}
+            File.Delete(Path.Combine(temp, f))
+        Next
+        Ui.Run(Sub()
+                   Using msg As New Risponditore
+                       Dim frm = Elenca(True, #12/1/2026#, #12/31/2026#, msg)
+                       Chiama(frm, "dataGridView1_CellClick", frm.DataGridView1, New DataGridViewCellEventArgs(5, Riga(frm, "V-2026/8841").Index))
+                   End Using
+               End Sub)
+        Dim html = File.ReadAllText(Path.Combine(temp, "IT05555555555_00R02.html"))
+        Assert.Contains("V-2026/8841", html)
+        Assert.Contains("Cartiera Gamma S.p.A.", html)
+        Assert.Contains("115.90", html)
+        Dim pdf = Path.Combine(temp, "IT05555555555_00R02.pdf")
+        Assert.Equal("%PDF", Text.Encoding.ASCII.GetString(File.ReadAllBytes(pdf), 0, 4))
+        Dim allegato = Path.Combine(temp, "DDT_8841.txt")
+        Assert.StartsWith("Documento di trasporto n. 8841", File.ReadAllText(allegato))
+        Assert.Contains(pdf, File.ReadAllLines(Aperti))
+        Assert.Contains(allegato, File.ReadAllLines(Aperti))
+    End Sub
+
 End Class
