@@ -52,6 +52,8 @@ Public Class ServizioTests
                    Using msg As New Risponditore With {.Risposta = DialogResult.Yes}
                        Dim frm = Connetti("AcmeProva2026", cartella)
                        frm.InvioFattureToolStripMenuItem.PerformClick()
+                       ' The progress closes with the last file; the log is written after it.
+                       Attendi(Function() Not frm.BackgroundWorker1.IsBusy)
                        Assert.Equal("Confermi invio fatture?", msg.Testi.Last())
                    End Using
                End Sub)

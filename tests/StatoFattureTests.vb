@@ -89,11 +89,10 @@ Public Class StatoFattureTests
         Ui.Run(Sub()
                    Using msg As New Risponditore
                        Dim frm = Elenca(True, #12/1/2026#, #12/31/2026#, msg)
-                       ' The export's worker, with the rows as the button hands them on: uid and reception date.
-                       Dim elenco = frm.DataGridView1.Rows.Cast(Of DataGridViewRow)().Select(Function(r) New List(Of String) From {CType(r.Cells(5).Tag, UID).b, CDate(r.Cells(1).Value).ToString("yyyy-MM-dd")}).ToList()
-                       Dim lavoro As New ComponentModel.DoWorkEventArgs(elenco)
-                       Chiama(frm, "BackgroundWorker1_DoWork", frm.BackgroundWorker1, lavoro)
-                       Assert.StartsWith("/tmp/fe_acme\CSV\FatturePassive_", CStr(lavoro.Result))
+                       frm.btExportFatturePassive.PerformClick()
+                       Attendi(Function() msg.Testi.Any(Function(t) t.StartsWith("Il file ")))
+                       Assert.StartsWith("Il file /tmp/fe_acme\CSV\FatturePassive_", msg.Testi.Last())
+                       Assert.EndsWith(".csv è stato creato con successo!", msg.Testi.Last())
                    End Using
                End Sub)
         Dim righe = File.ReadAllLines(Directory.GetFiles(cartellaCsv, "FatturePassive_*.csv").Single()).Select(Function(r) r.Split(";"c)).ToList()

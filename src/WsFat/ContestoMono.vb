@@ -9,8 +9,8 @@ Namespace WsFat
     ''' Under Mono, HttpWebRequest resumes the repeat of a request that met the Basic authentication
     ''' challenge on the caller's SynchronizationContext. Called from the forms' thread, which waits
     ''' for the reply, the repeat never runs and the call times out. Each request therefore leaves
-    ''' the calling thread without its context, which comes back as soon as the thread runs its
-    ''' messages again.
+    ''' the calling thread without its context, which comes back with the reply, or, where the call
+    ''' fails, once the thread's message loop is idle again.
     ''' </summary>
     Public Class ContestoMono
         Implements IEndpointBehavior, IClientMessageInspector
@@ -23,12 +23,18 @@ Namespace WsFat
             Dim contesto = SynchronizationContext.Current
             If contesto IsNot Nothing Then
                 SynchronizationContext.SetSynchronizationContext(Nothing)
-                contesto.Post(Sub(s) SynchronizationContext.SetSynchronizationContext(contesto), Nothing)
+                Dim ripristina As EventHandler = Nothing
+                ripristina = Sub(sender, e)
+                                 RemoveHandler System.Windows.Forms.Application.Idle, ripristina
+                                 If SynchronizationContext.Current Is Nothing Then SynchronizationContext.SetSynchronizationContext(contesto)
+                             End Sub
+                AddHandler System.Windows.Forms.Application.Idle, ripristina
             End If
-            Return Nothing
+            Return contesto
         End Function
 
         Public Sub AfterReceiveReply(ByRef reply As Message, correlationState As Object) Implements IClientMessageInspector.AfterReceiveReply
+            If correlationState IsNot Nothing Then SynchronizationContext.SetSynchronizationContext(CType(correlationState, SynchronizationContext))
         End Sub
 
         Public Sub AddBindingParameters(endpoint As ServiceEndpoint, bindingParameters As BindingParameterCollection) Implements IEndpointBehavior.AddBindingParameters
