@@ -28,4 +28,22 @@ Public Class StartTests
                End Sub)
     End Sub
 
+    <Fact>
+    Public Sub InfoMostraTitoloVersioneECopyright()
+        Ui.Run(Sub()
+                   Using msg As New Risponditore
+                       Dim frm = FatElettronica.My.MyProject.Forms.FrmMenu
+                       frm.Show()
+                       frm.InfoToolStripMenuItem.PerformClick()
+                       Dim info = FatElettronica.My.MyProject.Forms.SplashScreen1
+                       Assert.True(info.Visible)
+                       Assert.Equal("Info", info.Text)
+                       Assert.Equal(FormBorderStyle.FixedSingle, info.FormBorderStyle)
+                       Assert.Equal("Fattura Elettronica", info.ApplicationTitle.Text)
+                       Assert.Equal("Versione 1.0.0.0", info.Version.Text)
+                       Assert.Equal("© GALNONIA S.r.l.", info.Copyright.Text)
+                   End Using
+               End Sub)
+    End Sub
+
 End Class
