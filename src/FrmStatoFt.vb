@@ -232,7 +232,6 @@ Public Class FrmStatoFt
                 End If
 
                 DataGridView1.Columns(1).HeaderText = IIf(RbAttive.Checked = True, "Data", "Data Ricezione")
-                DataGridView1.ColumnHeadersHeight = 500
                 DataGridView1.Columns(1).HeaderCell.Style.Font = New Font("Segoe UI", "12", FontStyle.Bold, GraphicsUnit.Pixel)
                 DataGridView1.Columns(2).HeaderCell.Style.Font = New Font("Segoe UI", "12", FontStyle.Bold, GraphicsUnit.Pixel)
                 DataGridView1.Columns(3).HeaderCell.Style.Font = New Font("Segoe UI", "12", FontStyle.Bold, GraphicsUnit.Pixel)

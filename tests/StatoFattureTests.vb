@@ -35,6 +35,8 @@ Public Class StatoFattureTests
                        Assert.Equal("Documento accettato", accettata.Cells(3).Value)
                        Assert.Equal("Notifica di scarto", Riga(frm, "FT-2026-119").Cells(3).Value)
                        Assert.Equal("Data", frm.DataGridView1.Columns(1).HeaderText)
+                       ' The header leaves room for the rows.
+                       Assert.InRange(frm.DataGridView1.ColumnHeadersHeight, 1, frm.DataGridView1.ClientSize.Height \ 2)
                        Assert.False(frm.btExportFatturePassive.Enabled)
                    End Using
                End Sub)
