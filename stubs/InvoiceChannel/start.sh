@@ -17,6 +17,10 @@ if [ ! -s cert.pem ] || [ ! -s key.pem ]; then
     -subj "/CN=fatturapa.ifin.it" \
     -addext "subjectAltName=DNS:fatturapa.ifin.it,DNS:invoice-test.demoifin.it" 2>/dev/null
 fi
+# Mono would take a certificate made earlier for the same names (another clone's) before this one.
+for f in ~/.config/.mono/certs/Trust/*.cer; do
+  openssl x509 -inform DER -in "$f" -noout -subject 2>/dev/null | grep -q "CN *= *fatturapa.ifin.it" && rm -f "$f"
+done
 cert-sync --user cert.pem >/dev/null
 
 for h in $hosts; do
