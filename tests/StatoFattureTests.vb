@@ -3,7 +3,7 @@ Imports FatElettronica
 Public Class StatoFattureTests
 
     ''' <summary>Connects to the stand-in's ACME account and opens Stato Fatture on a range.</summary>
-    Private Shared Function Elenca(passive As Boolean, dal As Date, al As Date, msg As Risponditore) As FrmStatoFt
+    Private Shared Function Elenca(passive As Boolean, dal As Date, al As Date) As FrmStatoFt
         ServizioTests.Connetti("AcmeProva2026", "/tmp/fe_acme")
         Dim frm = FatElettronica.My.MyProject.Forms.FrmStatoFt
         frm.Show()
@@ -24,7 +24,7 @@ Public Class StatoFattureTests
     Public Sub LeFattureAttiveDelPeriodoConStatoEDescrizione()
         Ui.Run(Sub()
                    Using msg As New Risponditore
-                       Dim frm = Elenca(False, #12/1/2026#, #12/31/2026#, msg)
+                       Dim frm = Elenca(False, #12/1/2026#, #12/31/2026#)
                        Dim numeri = frm.DataGridView1.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(0).Value)).ToList()
                        Assert.Contains("FT-2026-118", numeri)
                        Assert.DoesNotContain("FT-2026-041", numeri)
@@ -46,7 +46,7 @@ Public Class StatoFattureTests
     Public Sub LeFatturePassiveConLaDataDiRicezione()
         Ui.Run(Sub()
                    Using msg As New Risponditore
-                       Dim frm = Elenca(True, #12/1/2026#, #12/31/2026#, msg)
+                       Dim frm = Elenca(True, #12/1/2026#, #12/31/2026#)
                        Assert.Equal(2, frm.DataGridView1.Rows.Count)
                        Assert.Equal("La fattura è stata approvata da un utente.", Riga(frm, "V-2026/8841").Cells(3).Value)
                        Assert.Equal("11/12/2026", Riga(frm, "V-2026/8841").Cells(1).Value)
@@ -61,7 +61,7 @@ Public Class StatoFattureTests
     Public Sub UnPeriodoSenzaFattureLoDice()
         Ui.Run(Sub()
                    Using msg As New Risponditore
-                       Dim frm = Elenca(False, #1/1/2025#, #1/31/2025#, msg)
+                       Dim frm = Elenca(False, #1/1/2025#, #1/31/2025#)
                        Assert.Equal("Nessuna Fattura trovata", msg.Testi.Last())
                        Assert.Equal(0, frm.DataGridView1.Rows.Count)
                    End Using
@@ -72,7 +72,7 @@ Public Class StatoFattureTests
     Public Sub LEsitoScriveLoStatoEApreIlFile()
         Ui.Run(Sub()
                    Using msg As New Risponditore
-                       Dim frm = Elenca(False, #12/1/2026#, #12/31/2026#, msg)
+                       Dim frm = Elenca(False, #12/1/2026#, #12/31/2026#)
                        For Each numero In {"FT-2026-118", "FT-2026-119"}
                            Chiama(frm, "dataGridView1_CellClick", frm.DataGridView1, New DataGridViewCellEventArgs(4, Riga(frm, numero).Index))
                        Next
@@ -90,7 +90,7 @@ Public Class StatoFattureTests
         If Directory.Exists(cartellaCsv) Then Directory.Delete(cartellaCsv, True)
         Ui.Run(Sub()
                    Using msg As New Risponditore
-                       Dim frm = Elenca(True, #12/1/2026#, #12/31/2026#, msg)
+                       Dim frm = Elenca(True, #12/1/2026#, #12/31/2026#)
                        frm.btExportFatturePassive.PerformClick()
                        Attendi(Function() msg.Testi.Any(Function(t) t.StartsWith("Il file ")))
                        Assert.StartsWith("Il file /tmp/fe_acme\CSV\FatturePassive_", msg.Testi.Last())
@@ -116,7 +116,7 @@ Public Class StatoFattureTests
         Next
         Ui.Run(Sub()
                    Using msg As New Risponditore
-                       Dim frm = Elenca(True, #12/1/2026#, #12/31/2026#, msg)
+                       Dim frm = Elenca(True, #12/1/2026#, #12/31/2026#)
                        Chiama(frm, "dataGridView1_CellClick", frm.DataGridView1, New DataGridViewCellEventArgs(5, Riga(frm, "V-2026/8841").Index))
                    End Using
                End Sub)

@@ -17,10 +17,12 @@ if [ ! -s cert.pem ] || [ ! -s key.pem ]; then
     -subj "/CN=fatturapa.ifin.it" \
     -addext "subjectAltName=DNS:fatturapa.ifin.it,DNS:invoice-test.demoifin.it" 2>/dev/null
 fi
-# Mono would take a certificate made earlier for the same names (another clone's) before this one.
+# Mono would keep a certificate made earlier for the same names (another clone's) instead of this
+# one: in its legacy store by key id, in its BTLS store under the subject's hash.
 for f in ~/.config/.mono/certs/Trust/*.cer; do
   openssl x509 -inform DER -in "$f" -noout -subject 2>/dev/null | grep -q "CN *= *fatturapa.ifin.it" && rm -f "$f"
 done
+rm -f ~/.config/.mono/new-certs/Trust/"$(openssl x509 -in cert.pem -noout -subject_hash)".0
 cert-sync --user cert.pem >/dev/null
 
 for h in $hosts; do
