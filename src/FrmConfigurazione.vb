@@ -61,9 +61,9 @@ Public Class FrmConfigurazione
         For Each colint As XmlNode In a_doc("config").ChildNodes
 
             DataGridView1.Rows.Add()
-            ' Element names are "IT" plus the VAT number, so the first two characters are dropped:
-            ' "IT01234567890" shows as "01234567890".
-            DataGridView1.Rows(n).Cells(1).Value = Mid(colint.Name(), 3)
+            ' Element names are "IT" plus the VAT number, encoded where it holds characters a name
+            ' can't, so the first two characters are dropped: "IT01234567890" shows as "01234567890".
+            DataGridView1.Rows(n).Cells(1).Value = Mid(XmlConvert.DecodeName(colint.Name()), 3)
             DataGridView1.Rows(n).Cells(0).Value = colint.ChildNodes(0).InnerText
             DataGridView1.Rows(n).Cells(2).Value = colint.ChildNodes(1).InnerText
 
@@ -100,7 +100,7 @@ Public Class FrmConfigurazione
                 Continue For
             End If
             'write tag and value  
-            xmlout.WriteStartElement("IT" & DataGridView1.Rows(p_int).Cells(1).Value)
+            xmlout.WriteStartElement(XmlConvert.EncodeLocalName("IT" & DataGridView1.Rows(p_int).Cells(1).Value))
             xmlout.WriteStartElement("RagSoc")
             xmlout.WriteString(DataGridView1.Rows(p_int).Cells(0).Value)
             xmlout.WriteEndElement()
@@ -175,6 +175,8 @@ Public Class FrmConfigurazione
             End If
 
             Dim pathradice_temp As String = DataGridView1.Rows(p_int).Cells(3).Value
+            ' An account without its own folder uses the base one, made above.
+            If pathradice_temp = "" Then Continue For
 
             Try
 
@@ -211,9 +213,8 @@ Public Class FrmConfigurazione
 
 
 
-        ' The dialog result is not checked, so cancelling keeps whatever path the dialog last
-        ' held.
-        FolderBrowserDialog1.ShowDialog()
+        ' Cancelling keeps the base folder as it was.
+        If FolderBrowserDialog1.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
 
         Dim path_radice As String = FolderBrowserDialog1.SelectedPath
 

@@ -177,6 +177,7 @@ Partial Class FrmMenu
         '
         'BackgroundWorker1
         '
+        Me.BackgroundWorker1.WorkerReportsProgress = True
         '
         'PictureBox1
         '

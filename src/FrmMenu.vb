@@ -70,6 +70,7 @@ Public Class FrmMenu
                 My.Settings.Save()
 
                 Dim n As String = ultima_config_settings()
+                If n = f Then Exit Try
                 File.Delete(n)
 
                 File.Copy(f, n)
@@ -252,7 +253,7 @@ Public Class FrmMenu
                 .Text = el.ChildNodes(0).InnerText.Replace("&", "&&")
                 ' Mid is 1-based, so the user is the element name without its first two
                 ' characters, and xx123 gives 123.
-                .Tag = New utente_psw With {.user = Mid(el.Name, 3), .psw = el.ChildNodes(1).InnerText, .path = tmp_path}
+                .Tag = New utente_psw With {.user = Mid(XmlConvert.DecodeName(el.Name), 3), .psw = el.ChildNodes(1).InnerText, .path = tmp_path}
                 AddHandler .Click, AddressOf click_piva
 
 
@@ -322,8 +323,10 @@ Public Class FrmMenu
             Dim flusso As New WsFat.objFlusso
 
             ' Flows whose path contains import are skipped. When several match, the last one in
-            ' the list wins.
-            For Each flusso In riepilogo
+            ' the list wins; a kind the producer lacks stays empty.
+            AliasFlusso = ""
+            AliasFlussoPA = ""
+            For Each flusso In If(riepilogo, New WsFat.objFlusso() {})
                 If flusso.ciclo.ToLower = "attivo" Then   'normale
                     If Not flusso.path.ToLower.Contains("import") Then AliasFlussoPA = flusso.aliasFlusso
                 End If
@@ -512,10 +515,10 @@ Public Class FrmMenu
                     MsgBox("3 - " & ex.Message)
                 End Try
 
-            End If
+                count += 1
+                BackgroundWorker1.ReportProgress(count)
 
-            count += 1
-            BackgroundWorker1.ReportProgress(count)
+            End If
 
         Next
 
@@ -545,6 +548,7 @@ Public Class FrmMenu
             fs = New FileStream(f_nomefilexml, FileMode.Open, FileAccess.Read)
             OBJxml.Load(fs)
         Catch
+            If Not IsNothing(fs) Then fs.Close()
             Return "FPR12"
         End Try
 

@@ -19,6 +19,11 @@ Public Class FrmProgressBar
     End Sub
 
 
+    Private Sub backgroundworker_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
+        ' The work can end short of the maximum, as when it fails.
+        Me.Close()
+    End Sub
+
     Private Sub RectangleShape1_Click(sender As Object, e As System.EventArgs) Handles RectangleShape1.Click
 
     End Sub

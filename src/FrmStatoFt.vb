@@ -359,6 +359,7 @@ Public Class FrmStatoFt
                     Try
                         File.WriteAllBytes(percorso_allegato, lista_allegati(r).dati)
                     Catch ex As Exception
+                        Continue For
                     End Try
                     Process.Start(percorso_allegato)
                 Next
@@ -695,6 +696,10 @@ Public Class FrmStatoFt
     End Function
 
     Private Sub BackgroundWorker1_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
+        If e.Error IsNot Nothing Then
+            MsgBox("Errore durante l'export" & vbCr & e.Error.Message, MsgBoxStyle.Critical, "Export fatture passive")
+            Exit Sub
+        End If
         MsgBox("Il file " & CStr(e.Result) & " è stato creato con successo!", MsgBoxStyle.Information, "Export fatture passive")
     End Sub
 End Class

@@ -41,7 +41,11 @@ Public Class INIT
             MsgBox(msgout)
         Else
             Dim risp() As objSoggettoProduttore = proxy.getSoggettoProduttoreList(Nothing, v_produttore, Nothing, 0, 0)
-            MsgBox("P.Iva " & risp(0).piva)
+            If IsNothing(risp) OrElse risp.Length = 0 Then
+                MsgBox("Nessun produttore trovato", MsgBoxStyle.Information, "Produttore")
+            Else
+                MsgBox("P.Iva " & risp(0).piva)
+            End If
         End If
     End Sub
 
@@ -52,7 +56,11 @@ Public Class INIT
             MsgBox(msgout)
         Else
             Dim risp() As objFlusso = proxy.getFlussoList(v_produttore)
-            MsgBox("Alias Flusso: " & risp(0).aliasFlusso)
+            If IsNothing(risp) OrElse risp.Length = 0 Then
+                MsgBox("Nessun flusso trovato", MsgBoxStyle.Information, "Flussi")
+            Else
+                MsgBox("Alias Flusso: " & risp(0).aliasFlusso)
+            End If
         End If
     End Sub
     ' ******************************************* GET Stato By uud
@@ -189,14 +197,14 @@ Public Class INIT
 
     Private Sub FileSystemWatcher1_Created(sender As Object, e As FileSystemEventArgs) Handles FileSystemWatcher1.Created
         For i = 1 To 10
-            My.Computer.FileSystem.CopyFile(FileSystemWatcher1.Path & "\" & e.Name, FileSystemWatcher1.Path & "\" & e.Name & "visto" & i)
+            My.Computer.FileSystem.CopyFile(FileSystemWatcher1.Path & "\" & e.Name, FileSystemWatcher1.Path & "\" & e.Name & "visto" & i, True)
         Next
 
     End Sub
 
     Private Sub FileSystemWatcher2_Changed(sender As Object, e As FileSystemEventArgs) Handles FileSystemWatcher2.Changed
         For i = 1 To 10
-            My.Computer.FileSystem.CopyFile(FileSystemWatcher2.Path & "\" & e.Name, FileSystemWatcher2.Path & "\" & e.Name & "visto" & i)
+            My.Computer.FileSystem.CopyFile(FileSystemWatcher2.Path & "\" & e.Name, FileSystemWatcher2.Path & "\" & e.Name & "visto" & i, True)
         Next
     End Sub
 

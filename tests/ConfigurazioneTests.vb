@@ -21,14 +21,19 @@ Public Class ConfigurazioneTests
                    frm.PathLabel.Text = Comune
                    frm.DataGridView1.Rows.Add("ACME S.r.l.", "01234567890", "AcmeProva2026")
                    frm.DataGridView1.Rows.Add("Beta", "11111111111", "x", Beta)
+                   ' A number with a space is kept as typed.
+                   frm.DataGridView1.Rows.Add("Gamma", "333 33", "z", Beta)
                    ' A row with no company name is skipped.
                    frm.DataGridView1.Rows.Add(Nothing, "22222222222", "y")
                    frm.BtConferma.PerformClick()
                    Assert.True(frm.IsDisposed)
+                   Dim riaperto = FatElettronica.My.MyProject.Forms.FrmConfigurazione
+                   riaperto.Show()
+                   Assert.Equal("333 33", riaperto.DataGridView1.Rows(2).Cells(1).Value)
                End Sub)
         Dim config As New XmlDocument
         config.LoadXml(FatElettronica.My.MySettings.Default.config)
-        Assert.Equal({"IT01234567890", "IT11111111111"}, config("config").ChildNodes.Cast(Of XmlNode)().Select(Function(n) n.Name))
+        Assert.Equal({"IT01234567890", "IT11111111111", "IT333 33"}, config("config").ChildNodes.Cast(Of XmlNode)().Select(Function(n) XmlConvert.DecodeName(n.Name)))
         Assert.Equal("AcmeProva2026", config("config")("IT01234567890")("Psw").InnerText)
         Assert.Equal(Beta, config("config")("IT11111111111")("Path").InnerText)
         Assert.Equal({"ACME", Comune}, File.ReadAllLines(Path.Combine(Application.LocalUserAppDataPath, "configurazione.txt")))
@@ -55,6 +60,12 @@ Public Class ConfigurazioneTests
                    ' Names are upper-cased on screen only.
                    Assert.Equal("Acme S.r.l.", acme.Cells(0).Value)
                    Assert.Equal("ACME S.R.L.", acme.Cells(0).FormattedValue)
+                   ' Cancelling the folder dialog keeps the common folder, whatever the dialog held.
+                   frm.FolderBrowserDialog1.SelectedPath = Beta
+                   Using msg As New Risponditore With {.Risposta = DialogResult.Cancel}
+                       frm.Bt_path.PerformClick()
+                   End Using
+                   Assert.Equal(Comune, frm.PathLabel.Text)
                End Sub)
     End Sub
 

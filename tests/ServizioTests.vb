@@ -26,6 +26,13 @@ Public Class ServizioTests
                        ' The flow whose path holds "import" is skipped.
                        Assert.Equal("CA-B2B12-ACME-01234567890", AliasFlusso)
                        Assert.Equal("CA-PA12-ACME-01234567890", AliasFlussoPA)
+                       ' A company without flows keeps none of the previous one's.
+                       Configura("ACME", "/tmp/fe_acme", "<config><IT03333333333><RagSoc>ACME Tre</RagSoc><Psw>AcmeTre2026</Psw></IT03333333333></config>")
+                       frm.leggi()
+                       frm.ConnettiToolStripMenuItem.DropDownItems(0).PerformClick()
+                       Assert.Equal(" wsACME-03333333333", frm.ToolStripStatusLabel2.Text)
+                       Assert.Equal("", AliasFlusso)
+                       Assert.Equal("", AliasFlussoPA)
                    End Using
                End Sub)
     End Sub

@@ -106,18 +106,33 @@ Public Class StatoFattureTests
         Assert.Equal("12/2026", legale(14))
         Assert.Equal("200.00", legale(15))
         Assert.Equal("2026-12-04", legale.Last())
+        ' An export that fails says so and closes its progress.
+        Directory.Delete(cartellaCsv, True)
+        File.WriteAllText(cartellaCsv, "")
+        Try
+            Ui.Run(Sub()
+                       Using msg As New Risponditore
+                           Elenca(True, #12/1/2026#, #12/31/2026#).btExportFatturePassive.PerformClick()
+                           Assert.StartsWith("Errore durante l'export", msg.Testi.Last())
+                       End Using
+                   End Sub)
+        Finally
+            File.Delete(cartellaCsv)
+        End Try
     End Sub
 
     <Fact>
     Public Sub IlPdfDellaFatturaConISuoiAllegati()
         Dim temp = Path.GetTempPath()
-        For Each f In {"IT05555555555_00R02.html", "IT05555555555_00R02.pdf", "DDT_8841.txt"}
+        For Each f In {"IT05555555555_00R02.html", "IT05555555555_00R02.pdf", "DDT_8841.txt", "IT09876543210_00R01.pdf"}
             File.Delete(Path.Combine(temp, f))
         Next
         Ui.Run(Sub()
                    Using msg As New Risponditore
                        Dim frm = Elenca(True, #12/1/2026#, #12/31/2026#)
                        Chiama(frm, "dataGridView1_CellClick", frm.DataGridView1, New DataGridViewCellEventArgs(5, Riga(frm, "V-2026/8841").Index))
+                       ' One without attachments.
+                       Chiama(frm, "dataGridView1_CellClick", frm.DataGridView1, New DataGridViewCellEventArgs(5, Riga(frm, "12/2026").Index))
                    End Using
                End Sub)
         Dim html = File.ReadAllText(Path.Combine(temp, "IT05555555555_00R02.html"))
@@ -130,6 +145,7 @@ Public Class StatoFattureTests
         Assert.StartsWith("Documento di trasporto n. 8841", File.ReadAllText(allegato))
         Assert.Contains(pdf, File.ReadAllLines(Aperti))
         Assert.Contains(allegato, File.ReadAllLines(Aperti))
+        Assert.Contains(Path.Combine(temp, "IT09876543210_00R01.pdf"), File.ReadAllLines(Aperti))
     End Sub
 
 End Class

@@ -9,6 +9,8 @@ Module Ui
     ''' <summary>What the program handed to the system to open, one path a line (see apri/xdg-open).</summary>
     Public ReadOnly Aperti As String = Path.Combine(Path.GetTempPath(), "fe_aperti.txt")
     Private contesto As SynchronizationContext
+    ''' <summary>The forms that Risponditore found left open.</summary>
+    Public ReadOnly Errori As New List(Of Exception)
 
     Sub New()
         Environment.SetEnvironmentVariable("PATH", Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "apri") & ":" & Environment.GetEnvironmentVariable("PATH"))
@@ -34,6 +36,7 @@ Module Ui
     ''' <summary>Runs the body on the UI thread, then closes the forms it left open.</summary>
     Public Sub Run(body As Action)
         Dim errore As Exception = Nothing
+        Errori.Clear()
         contesto.Send(Sub()
                           Try
                               body()
@@ -45,6 +48,7 @@ Module Ui
                               Next
                           End Try
                       End Sub, Nothing)
+        If errore Is Nothing Then errore = Errori.FirstOrDefault()
         If errore IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(errore).Throw()
     End Sub
 
@@ -77,8 +81,9 @@ Module Ui
 End Module
 
 ''' <summary>
-''' Answers the message boxes that the program opens on the test's thread, as a user would, and
-''' keeps their texts.
+''' Answers the message boxes and folder dialogs that the program opens on the test's thread, as a
+''' user would, and keeps their texts. After two minutes it closes every form, so that a form left
+''' open fails the test instead of holding it.
 ''' </summary>
 Public Class Risponditore
     Implements IDisposable
@@ -86,6 +91,7 @@ Public Class Risponditore
     Public ReadOnly Testi As New List(Of String)
     Public Risposta As DialogResult = DialogResult.OK
     Private ReadOnly timer As New Windows.Forms.Timer With {.Interval = 100}
+    Private ReadOnly limite As Date = Now.AddMinutes(2)
 
     Public Sub New()
         AddHandler timer.Tick, AddressOf Rispondi
@@ -97,6 +103,12 @@ Public Class Risponditore
             If f.GetType().Name = "MessageBoxForm" AndAlso f.Visible Then
                 Testi.Add(CStr(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(f)))
                 f.DialogResult = Risposta
+            ElseIf f.GetType().Name = "DialogForm" AndAlso f.Visible Then
+                Testi.Add(f.Text)
+                f.DialogResult = Risposta
+            ElseIf Now > limite Then
+                Errori.Add(New TimeoutException(f.Name & " è rimasto aperto"))
+                f.Close()
             End If
         Next
     End Sub
