@@ -9,7 +9,7 @@ Module Ui
     ''' <summary>What the program handed to the system to open, one path a line (see apri/xdg-open).</summary>
     Public ReadOnly Aperti As String = Path.Combine(Path.GetTempPath(), "fe_aperti.txt")
     Private contesto As SynchronizationContext
-    ''' <summary>The forms that Risponditore found left open.</summary>
+    ''' <summary>The forms that Risponditore found left open, as errors for Run to throw.</summary>
     Public ReadOnly Errori As New List(Of Exception)
 
     Sub New()
