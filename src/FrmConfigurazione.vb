@@ -58,23 +58,23 @@ Public Class FrmConfigurazione
 
 
         DataGridView1.Rows.Clear()
-        For Each colint As XmlNode In a_doc("config").ChildNodes
+        For Each el As XmlNode In a_doc("config").ChildNodes
 
             DataGridView1.Rows.Add()
             ' Element names are "IT" plus the VAT number, encoded where it holds characters a name
             ' can't, so the first two characters are dropped: "IT01234567890" shows as "01234567890".
-            DataGridView1.Rows(n).Cells(1).Value = Mid(XmlConvert.DecodeName(colint.Name()), 3)
-            DataGridView1.Rows(n).Cells(0).Value = colint.ChildNodes(0).InnerText
-            DataGridView1.Rows(n).Cells(2).Value = colint.ChildNodes(1).InnerText
+            DataGridView1.Rows(n).Cells(1).Value = Mid(XmlConvert.DecodeName(el.Name()), 3)
+            DataGridView1.Rows(n).Cells(0).Value = el.ChildNodes(0).InnerText
+            DataGridView1.Rows(n).Cells(2).Value = el.ChildNodes(1).InnerText
 
             ' Child order is RagSoc, Psw, Path. Entries without a Path, such as imported ones,
             ' take the base folder, so the text file must be read before this runs.
-            If IsNothing(colint.ChildNodes(2)) Then
+            If IsNothing(el.ChildNodes(2)) Then
                 DataGridView1.Rows(n).Cells(3).Value = PathLabel.Text
                 DataGridView1.Rows(n).Cells(3).ToolTipText = PathLabel.Text
             Else
-                DataGridView1.Rows(n).Cells(3).Value = colint.ChildNodes(2).InnerText
-                DataGridView1.Rows(n).Cells(3).ToolTipText = colint.ChildNodes(2).InnerText
+                DataGridView1.Rows(n).Cells(3).Value = el.ChildNodes(2).InnerText
+                DataGridView1.Rows(n).Cells(3).ToolTipText = el.ChildNodes(2).InnerText
             End If
             n += 1
 
@@ -310,20 +310,20 @@ Public Class FrmConfigurazione
 
                 Dim n As Object
 
-                For Each colint As XmlNode In a_doc("config").ChildNodes
+                For Each el As XmlNode In a_doc("config").ChildNodes
 
                     ' The element name keeps its "IT" prefix. Child 0 is the company name and
                     ' child 1 the password; any Path is dropped.
-                    Dim n1 As String = colint.Name
-                    Dim n2 As String = colint.ChildNodes(1).InnerText
-                    Dim n3 As String = colint.ChildNodes(0).InnerText
+                    Dim nome As String = el.Name
+                    Dim psw As String = el.ChildNodes(1).InnerText
+                    Dim ragsoc As String = el.ChildNodes(0).InnerText
 
-                    xmlout.WriteStartElement(n1)
+                    xmlout.WriteStartElement(nome)
                     xmlout.WriteStartElement("RagSoc")
-                    xmlout.WriteString(n3)
+                    xmlout.WriteString(ragsoc)
                     xmlout.WriteEndElement()
                     xmlout.WriteStartElement("Psw")
-                    xmlout.WriteString(n2)
+                    xmlout.WriteString(psw)
                     xmlout.WriteEndElement()
                     xmlout.WriteEndElement()
 

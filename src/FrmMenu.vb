@@ -133,15 +133,15 @@ Public Class FrmMenu
 
         Dim c As Integer = 1
         For Each el As XmlNode In document("config").ChildNodes
-            Dim v1 As String = el.Name
-            Dim v2 As String = el.InnerText
-            Dim v3 As String = "Ragione sociale " & CStr(c)
-            w.WriteStartElement(v1)
+            Dim nome As String = el.Name
+            Dim psw As String = el.InnerText
+            Dim ragsoc As String = "Ragione sociale " & CStr(c)
+            w.WriteStartElement(nome)
             w.WriteStartElement("RagSoc")
-            w.WriteString(v3)
+            w.WriteString(ragsoc)
             w.WriteEndElement()
             w.WriteStartElement("Psw")
-            w.WriteString(v2)
+            w.WriteString(psw)
             w.WriteEndElement()
             w.WriteEndElement()
             c = c + 1
@@ -542,7 +542,7 @@ Public Class FrmMenu
     Private Function LeggiFormatoTrasmissione(f_nomefilexml) As Object
         Dim OBJxml As New XmlDataDocument()
         Dim fs As FileStream
-        Dim document As XmlNode
+        Dim header As XmlNode
 
         Try
             fs = New FileStream(f_nomefilexml, FileMode.Open, FileAccess.Read)
@@ -552,7 +552,7 @@ Public Class FrmMenu
             Return "FPR12"
         End Try
 
-        document = OBJxml.GetElementsByTagName("FatturaElettronicaHeader")(0)
+        header = OBJxml.GetElementsByTagName("FatturaElettronicaHeader")(0)
         Dim CampoRic As XmlNode = OBJxml.GetElementsByTagName("FatturaElettronicaBody")(0)
 
         Dim v_element As String = "DatiTrasmissione\FormatoTrasmissione"
@@ -562,7 +562,7 @@ Public Class FrmMenu
         pathTxml.AddRange(v_element.Split("\"))
 
         Try
-            Dim xmlnode_ As XmlNode = document
+            Dim xmlnode_ As XmlNode = header
             ' Each step takes the first child with that name. A missing one makes the next access
             ' throw, which the catch turns into an empty string.
             While pathTxml.ToArray.Length > 0

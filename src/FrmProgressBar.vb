@@ -4,12 +4,12 @@ Public Class FrmProgressBar
 
     Public WithEvents backgroundworker As New System.ComponentModel.BackgroundWorker
 
-    Private Sub Form2_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub FrmProgressBar_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
         ' Assign max before showing the form; it is read only once, here.
         ProgressBar1.Maximum = max
     End Sub
 
-    Private Sub backgroundworker_ProgressChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ProgressChangedEventArgs) Handles BackgroundWorker1.ProgressChanged
+    Private Sub BackgroundWorker1_ProgressChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ProgressChangedEventArgs) Handles BackgroundWorker1.ProgressChanged
         ' With max 10, a report of 10 or more closes the form instead of setting Value.
         If e.ProgressPercentage < ProgressBar1.Maximum Then
             ProgressBar1.Value = e.ProgressPercentage
@@ -19,7 +19,7 @@ Public Class FrmProgressBar
     End Sub
 
 
-    Private Sub backgroundworker_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
+    Private Sub BackgroundWorker1_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
         ' The work can end short of the maximum, as when it fails.
         Me.Close()
     End Sub

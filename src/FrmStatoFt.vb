@@ -84,7 +84,7 @@ Public Class FrmStatoFt
 
                     Dim vuid As New UID
 
-                    vuid.b = lista_ft(i).Uid
+                    vuid.UID = lista_ft(i).Uid
                     vuid.UIDSDI = lista_ft(i).UidSdI
 
                     DataGridView1.Rows(i).Cells(5).Tag = vuid
@@ -313,7 +313,7 @@ Public Class FrmStatoFt
     Private Sub dataGridView1_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView1.CellClick
 
         If e.ColumnIndex = 5 And e.RowIndex >= 0 Then
-            Dim v_uid = CType(DataGridView1.Rows(e.RowIndex).Cells(5).Tag, UID).b
+            Dim v_uid = CType(DataGridView1.Rows(e.RowIndex).Cells(5).Tag, UID).UID
             Dim v_uidsdi = CType(DataGridView1.Rows(e.RowIndex).Cells(5).Tag, UID).UIDSDI
             Dim lista_allegati(1) As WsFat.objFile
 
@@ -369,7 +369,7 @@ Public Class FrmStatoFt
 
         If e.ColumnIndex = 4 And e.RowIndex >= 0 Then
 
-            Dim v_uid = CType(DataGridView1.Rows(e.RowIndex).Cells(5).Tag, UID).b
+            Dim v_uid = CType(DataGridView1.Rows(e.RowIndex).Cells(5).Tag, UID).UID
 
             Esito_Fattura(v_uid, e.RowIndex)
 
@@ -437,8 +437,8 @@ Public Class FrmStatoFt
         Return Nothing
     End Function
     Private Function xml_a_csv(nome As String, contenuto As String, data As String) As String
-        Dim test As New List(Of String)
-        test.Add(nome) 'NomeFile
+        Dim campi As New List(Of String)
+        campi.Add(nome) 'NomeFile
 
         Dim oxml As New XmlDataDocument
         oxml.XmlResolver = Nothing
@@ -454,28 +454,28 @@ Public Class FrmStatoFt
 
         Dim rootHeader As XmlNode = oxml.GetElementsByTagName("FatturaElettronicaHeader")(0)
         Dim rootBody As XmlNode = oxml.GetElementsByTagName("FatturaElettronicaBody")(0)
-        test.Add(campoxml(rootHeader, "CedentePrestatore\DatiAnagrafici\IdFiscaleIVA\IdPaese"))
-        test.Add(campoxml(rootHeader, "CedentePrestatore\DatiAnagrafici\IdFiscaleIVA\IdCodice"))
-        test.Add(campoxml(rootHeader, "CedentePrestatore\DatiAnagrafici\CodiceFiscale"))
+        campi.Add(campoxml(rootHeader, "CedentePrestatore\DatiAnagrafici\IdFiscaleIVA\IdPaese"))
+        campi.Add(campoxml(rootHeader, "CedentePrestatore\DatiAnagrafici\IdFiscaleIVA\IdCodice"))
+        campi.Add(campoxml(rootHeader, "CedentePrestatore\DatiAnagrafici\CodiceFiscale"))
 
 
-        test.Add(campoxml(rootHeader, "CedentePrestatore\DatiAnagrafici\Anagrafica\Denominazione"))
-        test.Add(campoxml(rootHeader, "CedentePrestatore\DatiAnagrafici\Anagrafica\Nome"))
-        test.Add(campoxml(rootHeader, "CedentePrestatore\DatiAnagrafici\Anagrafica\Cognome"))
-        test.Add(campoxml(rootHeader, "CedentePrestatore\Sede\Indirizzo"))
-        test.Add(campoxml(rootHeader, "CedentePrestatore\Sede\CAP"))
-        test.Add(campoxml(rootHeader, "CedentePrestatore\Sede\Comune"))
-        test.Add(campoxml(rootHeader, "CedentePrestatore\Sede\Provincia"))
-        test.Add(campoxml(rootHeader, "CedentePrestatore\Sede\Nazione"))
-        test.Add(campoxml(rootBody, "DatiGenerali\DatiGeneraliDocumento\TipoDocumento"))
-        test.Add(campoxml(rootBody, "DatiGenerali\DatiGeneraliDocumento\Data"))
-        test.Add(campoxml(rootBody, "DatiGenerali\DatiGeneraliDocumento\Numero"))
-        test.Add(campoxml(rootBody, "DatiGenerali\DatiGeneraliDocumento\DatiRitenuta\ImportoRitenuta"))
-        test.Add(campoxml(rootBody, "DatiGenerali\DatiGeneraliDocumento\DatiRitenuta\AliquotaRitenuta"))
-        test.Add(campoxml(rootBody, "DatiGenerali\DatiGeneraliDocumento\DatiBollo\ImportoBollo"))
-        test.Add(campoxml(rootBody, "DatiGenerali\DatiGeneraliDocumento\DatiCassaPrevidenziale\AlCassa"))
-        test.Add(campoxml(rootBody, "DatiGenerali\DatiGeneraliDocumento\DatiCassaPrevidenziale\ImportoContributoCassa"))
-        test.Add(campoxml(rootBody, "DatiGenerali\DatiGeneraliDocumento\ImportoTotaleDocumento"))
+        campi.Add(campoxml(rootHeader, "CedentePrestatore\DatiAnagrafici\Anagrafica\Denominazione"))
+        campi.Add(campoxml(rootHeader, "CedentePrestatore\DatiAnagrafici\Anagrafica\Nome"))
+        campi.Add(campoxml(rootHeader, "CedentePrestatore\DatiAnagrafici\Anagrafica\Cognome"))
+        campi.Add(campoxml(rootHeader, "CedentePrestatore\Sede\Indirizzo"))
+        campi.Add(campoxml(rootHeader, "CedentePrestatore\Sede\CAP"))
+        campi.Add(campoxml(rootHeader, "CedentePrestatore\Sede\Comune"))
+        campi.Add(campoxml(rootHeader, "CedentePrestatore\Sede\Provincia"))
+        campi.Add(campoxml(rootHeader, "CedentePrestatore\Sede\Nazione"))
+        campi.Add(campoxml(rootBody, "DatiGenerali\DatiGeneraliDocumento\TipoDocumento"))
+        campi.Add(campoxml(rootBody, "DatiGenerali\DatiGeneraliDocumento\Data"))
+        campi.Add(campoxml(rootBody, "DatiGenerali\DatiGeneraliDocumento\Numero"))
+        campi.Add(campoxml(rootBody, "DatiGenerali\DatiGeneraliDocumento\DatiRitenuta\ImportoRitenuta"))
+        campi.Add(campoxml(rootBody, "DatiGenerali\DatiGeneraliDocumento\DatiRitenuta\AliquotaRitenuta"))
+        campi.Add(campoxml(rootBody, "DatiGenerali\DatiGeneraliDocumento\DatiBollo\ImportoBollo"))
+        campi.Add(campoxml(rootBody, "DatiGenerali\DatiGeneraliDocumento\DatiCassaPrevidenziale\AlCassa"))
+        campi.Add(campoxml(rootBody, "DatiGenerali\DatiGeneraliDocumento\DatiCassaPrevidenziale\ImportoContributoCassa"))
+        campi.Add(campoxml(rootBody, "DatiGenerali\DatiGeneraliDocumento\ImportoTotaleDocumento"))
         For riepiloghi = 0 To 9
 
             Dim AliquotaIVA = "", Natura = "", SpeseAccessorie = "", Arrotondamento = "", ImponibileImporto = "", Imposta = "", EsigibilitaIVA = ""
@@ -495,22 +495,22 @@ Public Class FrmStatoFt
 
             End Try
 
-            test.Add(AliquotaIVA)
-            test.Add(Natura)
-            test.Add(SpeseAccessorie)
-            test.Add(Arrotondamento)
-            test.Add(ImponibileImporto)
-            test.Add(Imposta)
-            test.Add(EsigibilitaIVA)
+            campi.Add(AliquotaIVA)
+            campi.Add(Natura)
+            campi.Add(SpeseAccessorie)
+            campi.Add(Arrotondamento)
+            campi.Add(ImponibileImporto)
+            campi.Add(Imposta)
+            campi.Add(EsigibilitaIVA)
 
         Next
 
-        test.Add(data)
-        For c = 0 To test.ToArray.Length - 1
-            test(c) = test(c).Replace(";", " ")
+        campi.Add(data)
+        For c = 0 To campi.ToArray.Length - 1
+            campi(c) = campi(c).Replace(";", " ")
         Next
 
-        Dim s As String = String.Join(";", test.ToArray)
+        Dim s As String = String.Join(";", campi.ToArray)
         Return s
     End Function
 
@@ -578,14 +578,14 @@ Public Class FrmStatoFt
 
     End Sub
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles btExportFatturePassive.Click
+    Private Sub btExportFatturePassive_Click(sender As Object, e As EventArgs) Handles btExportFatturePassive.Click
 
         Dim righe As New List(Of List(Of String))
         For number = 0 To DataGridView1.Rows.Count - 1
             Dim elementi As New List(Of String)
-            elementi.Add(CType(DataGridView1.Rows(number).Cells(5).Tag, UID).b)
-            Dim test As Date = CType(DataGridView1.Rows(number).Cells(1).Value, Date)
-            elementi.Add(test.ToString("yyyy-MM-dd"))
+            elementi.Add(CType(DataGridView1.Rows(number).Cells(5).Tag, UID).UID)
+            Dim data_ricezione As Date = CType(DataGridView1.Rows(number).Cells(1).Value, Date)
+            elementi.Add(data_ricezione.ToString("yyyy-MM-dd"))
             righe.Add(elementi)
         Next
 
@@ -666,9 +666,9 @@ Public Class FrmStatoFt
             lista_data.Add(UID_data(1))
         Next
         For numero_UID = 0 To lista_uid.ToArray.Length - 1
-            Dim UIDuid As String = lista_uid(numero_UID)
+            Dim v_uid As String = lista_uid(numero_UID)
             Dim Data_ricezione As String = lista_data(numero_UID)
-            Dim xml() As String = UID_a_xml(UIDuid)
+            Dim xml() As String = UID_a_xml(v_uid)
             Dim nome_file_xml As String = xml(0)
             Dim contenuto_xml As String = xml(1)
             Dim riga_csv As String = xml_a_csv(nome_file_xml, contenuto_xml, Data_ricezione)

@@ -113,7 +113,7 @@ Public Class INIT
         Dim msgout As String = ""
         Dim ii As Integer
         Dim cp(1) As getListaFattureEntry
-        Dim dappe As WsFat.objFile
+        Dim v_ft_xml As WsFat.objFile
         Dim cpe As getListaFattureEntry
 
         If lbConnect.Text <> "Connesso" Then
@@ -135,8 +135,8 @@ Public Class INIT
                 MsgBox("Nessuna Fattura trovata", MsgBoxStyle.Information, "Lista Fatture")
             Else
                 For ii = 0 To risp.Length - 1
-                    dappe = proxy.getFatturaByUid((risp(ii).Uid), True)
-                    msgout = msgout & "Fattura Num: " & risp(ii).numero & " Del: " & risp(ii).data & " file: " & dappe.nomefile & " " & vbCrLf
+                    v_ft_xml = proxy.getFatturaByUid((risp(ii).Uid), True)
+                    msgout = msgout & "Fattura Num: " & risp(ii).numero & " Del: " & risp(ii).data & " file: " & v_ft_xml.nomefile & " " & vbCrLf
                 Next
                 MsgBox(msgout)
             End If

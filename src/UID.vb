@@ -2,7 +2,7 @@ Public Class UID
 
     Private _uid As String
     Private _uidsdi As String
-    Public Property b As Object
+    Public Property UID As Object
         Get
             Return _uid
         End Get
