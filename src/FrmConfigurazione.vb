@@ -54,7 +54,7 @@ Public Class FrmConfigurazione
             Exit Sub
         End Try
 
-        Dim n As Object = 0
+        Dim n As Integer = 0
 
 
         DataGridView1.Rows.Clear()
@@ -88,7 +88,7 @@ Public Class FrmConfigurazione
 
     Private Sub BtConferma_Click(sender As Object, e As EventArgs) Handles BtConferma.Click
 
-        Dim p_int As Object
+        Dim p_int As Integer
         Dim sBuilder As New StringBuilder()
         Dim xmlout As XmlWriter = XmlWriter.Create(sBuilder)
         'write opening tag  
@@ -123,8 +123,6 @@ Public Class FrmConfigurazione
         My.Settings.config = sBuilder.ToString
         My.Settings.Save()
 
-
-        Dim nome_xml As New List(Of List(Of String))
 
 
         salva_config(sBuilder.ToString)
@@ -226,8 +224,7 @@ Public Class FrmConfigurazione
         End If
 
         PathLabel.Text = path_radice
-        Dim pathesteso As Object = path_radice
-        ToolTip1.SetToolTip(PathLabel, pathesteso)
+        ToolTip1.SetToolTip(PathLabel, path_radice)
 
     End Sub
 
@@ -308,8 +305,6 @@ Public Class FrmConfigurazione
                 xmlout.WriteStartDocument(True)
                 xmlout.WriteStartElement("config")
 
-                Dim n As Object
-
                 For Each el As XmlNode In a_doc("config").ChildNodes
 
                     ' The element name keeps its "IT" prefix. Child 0 is the company name and
@@ -326,8 +321,6 @@ Public Class FrmConfigurazione
                     xmlout.WriteString(psw)
                     xmlout.WriteEndElement()
                     xmlout.WriteEndElement()
-
-                    n += 1
 
                 Next
 

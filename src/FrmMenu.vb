@@ -154,8 +154,6 @@ Public Class FrmMenu
         My.Settings.config = sb.ToString()
         My.Settings.Save()
 
-        Dim t = New List(Of List(Of String))()
-
         FrmConfigurazione.salva_config(sb.ToString())
 
     End Sub
@@ -227,7 +225,6 @@ Public Class FrmMenu
         ConnettiToolStripMenuItem.DropDownItems.Clear()
         pwd_piva.Clear()
 
-        Dim counter1 As Object = 0
         For Each el As XmlNode In document("config").ChildNodes
             pwd_piva.Add(el.ChildNodes(1).InnerText) 'la passwrd e nella 2° pos
 
@@ -259,8 +256,6 @@ Public Class FrmMenu
 
                 ConnettiToolStripMenuItem.DropDownItems.Add(voce)
             End With
-
-            counter1 += 1
         Next
 
     End Sub
@@ -350,10 +345,6 @@ Public Class FrmMenu
 
         Dim messaggio As String = ""
 
-        Dim v_riepilogo() As WsFat.objFattura
-
-        Dim idfattura(1) As WsFat.getListaFattureEntry
-
         If ToolStripStatusLabel2.Text = " Non Connesso" Then
             messaggio = "Attenzione! Eseguire connessione al Servizio. Impossibile Procedere"
             MsgBox(messaggio, MsgBoxStyle.Critical, "Fattura Elettronica")
@@ -389,9 +380,6 @@ Public Class FrmMenu
             Exit Sub
         End If
 
-
-        Dim v_file As WsFat.objFile = New WsFat.objFile
-        Dim v_ritorno As WsFat.objItem
 
         If ToolStripStatusLabel2.Text = " Non Connesso" Then
             Dim messaggio As Object = "Attenzione! Eseguire connessione al Servizio. Impossibile Procedere"
@@ -430,9 +418,6 @@ Public Class FrmMenu
     ''' files move to INVIATI.
     ''' </summary>
     Private Sub BackgroundWorker1_DoWork(sender As System.Object, e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWork
-
-        Dim dictionaryReaderQuotas As System.Xml.XmlDictionaryReaderQuotas = New System.Xml.XmlDictionaryReaderQuotas
-        dictionaryReaderQuotas.MaxStringContentLength = 100000
 
         Dim esito As New StringBuilder
         ' The name holds day, month, year, hour and minute, so two runs in the same minute write
@@ -553,7 +538,6 @@ Public Class FrmMenu
         End Try
 
         header = OBJxml.GetElementsByTagName("FatturaElettronicaHeader")(0)
-        Dim CampoRic As XmlNode = OBJxml.GetElementsByTagName("FatturaElettronicaBody")(0)
 
         Dim v_element As String = "DatiTrasmissione\FormatoTrasmissione"
         Dim v_valore As String = ""
@@ -565,7 +549,7 @@ Public Class FrmMenu
             Dim xmlnode_ As XmlNode = header
             ' Each step takes the first child with that name. A missing one makes the next access
             ' throw, which the catch turns into an empty string.
-            While pathTxml.ToArray.Length > 0
+            While pathTxml.Count > 0
                 xmlnode_ = xmlnode_(pathTxml(0))
                 pathTxml.RemoveAt(0)
             End While

@@ -12,7 +12,6 @@ Public Class FrmStatoFt
     Private Sub BtConferma_Click(sender As Object, e As EventArgs) Handles BtConferma.Click
 
         Dim lista_ft() As WsFat.objFattura
-        Dim msg_ As String = ""
         Dim i As Integer
         Dim lstf(1) As WsFat.getListaFattureEntry
 
@@ -38,7 +37,6 @@ Public Class FrmStatoFt
 
         lstf(1) = DataFine
 
-        msg_ = ""
         With v_azienda
 
             Try
@@ -74,8 +72,6 @@ Public Class FrmStatoFt
 
                 For i = 0 To lista_ft.Length - 1
 
-                    Dim uid_ft As String = lista_ft(i).Uid
-                    Dim uidsdi As String = lista_ft(i).UidSdI
                     DataGridView1.Rows.Add()
                     DataGridView1.Rows(i).Cells(0).Value = lista_ft(i).numero
                     Dim vl_data As String = lista_ft(i).data.ToShortDateString
@@ -232,11 +228,11 @@ Public Class FrmStatoFt
                 End If
 
                 DataGridView1.Columns(1).HeaderText = IIf(RbAttive.Checked = True, "Data", "Data Ricezione")
-                DataGridView1.Columns(1).HeaderCell.Style.Font = New Font("Segoe UI", "12", FontStyle.Bold, GraphicsUnit.Pixel)
-                DataGridView1.Columns(2).HeaderCell.Style.Font = New Font("Segoe UI", "12", FontStyle.Bold, GraphicsUnit.Pixel)
-                DataGridView1.Columns(3).HeaderCell.Style.Font = New Font("Segoe UI", "12", FontStyle.Bold, GraphicsUnit.Pixel)
-                DataGridView1.Columns(0).HeaderCell.Style.Font = New Font("Segoe UI", "12", FontStyle.Bold, GraphicsUnit.Pixel)
-                DataGridView1.Columns(4).HeaderCell.Style.Font = New Font("Microsoft Sans Serif", "20", FontStyle.Bold, GraphicsUnit.Pixel)
+                DataGridView1.Columns(1).HeaderCell.Style.Font = New Font("Segoe UI", 12, FontStyle.Bold, GraphicsUnit.Pixel)
+                DataGridView1.Columns(2).HeaderCell.Style.Font = New Font("Segoe UI", 12, FontStyle.Bold, GraphicsUnit.Pixel)
+                DataGridView1.Columns(3).HeaderCell.Style.Font = New Font("Segoe UI", 12, FontStyle.Bold, GraphicsUnit.Pixel)
+                DataGridView1.Columns(0).HeaderCell.Style.Font = New Font("Segoe UI", 12, FontStyle.Bold, GraphicsUnit.Pixel)
+                DataGridView1.Columns(4).HeaderCell.Style.Font = New Font("Microsoft Sans Serif", 20, FontStyle.Bold, GraphicsUnit.Pixel)
                 DataGridView1.Columns(4).HeaderText = " "
                 DataGridView1.EnableHeadersVisualStyles = False
                 GroupBox2.Visible = True
@@ -340,7 +336,7 @@ Public Class FrmStatoFt
             doc.Objects.Add(New ObjectSettings() With {.HtmlText = File.ReadAllText(path_html)})
 
             Dim conv As StandardConverter = New StandardConverter(New PdfToolset(New WinAnyCPUEmbeddedDeployment(New TempFolderDeployment())))
-            Dim vinteri As Object = conv.Convert(doc)
+            conv.Convert(doc)
             Process.Start(path_pdf)
 
             Dim risultato As Boolean
@@ -353,7 +349,7 @@ Public Class FrmStatoFt
             End Try
 
             If risultato AndAlso lista_allegati IsNot Nothing Then
-                For r As Object = 0 To lista_allegati.Count - 1
+                For r As Integer = 0 To lista_allegati.Count - 1
                     Dim percorso_allegato As String = PercorsoTemp(lista_allegati(r).nomefile)
                     If percorso_allegato Is Nothing Then Continue For
                     Try
@@ -377,9 +373,8 @@ Public Class FrmStatoFt
 
     End Sub
     Private Sub prova_xml(vv_uid)
-        Dim uid_ft As Object, nome_file_xml As String
-        uid_ft = vv_uid
-        Dim v_ft_xml As WsFat.objFile = proxy.getFatturaByUid(uid_ft, True)
+        Dim nome_file_xml As String
+        Dim v_ft_xml As WsFat.objFile = proxy.getFatturaByUid(vv_uid, True)
         nome_file_xml = v_ft_xml.nomefile
         Dim percorso_xml As String = PercorsoTemp(nome_file_xml)
         If percorso_xml Is Nothing Then Exit Sub
@@ -399,9 +394,8 @@ Public Class FrmStatoFt
         Process.Start(percorso_xml)
     End Sub
     Function get_xml(vv_uid)
-        Dim uid_ft As Object, nome_file_xml As String
-        uid_ft = vv_uid
-        Dim v_ft_xml As WsFat.objFile = proxy.getFatturaByUid(uid_ft, True)
+        Dim nome_file_xml As String
+        Dim v_ft_xml As WsFat.objFile = proxy.getFatturaByUid(vv_uid, True)
         nome_file_xml = v_ft_xml.nomefile
         Dim percorso_xml As String = PercorsoTemp(nome_file_xml)
         If percorso_xml Is Nothing Then
@@ -506,7 +500,7 @@ Public Class FrmStatoFt
         Next
 
         campi.Add(data)
-        For c = 0 To campi.ToArray.Length - 1
+        For c = 0 To campi.Count - 1
             campi(c) = campi(c).Replace(";", " ")
         Next
 
@@ -522,7 +516,7 @@ Public Class FrmStatoFt
         nodifiglio.AddRange(percorsonodi.Split("\"c))
         Try
             Dim nuovaradice As XmlNode = root
-            Do While nodifiglio.ToArray().Length > 0
+            Do While nodifiglio.Count > 0
                 nuovaradice = nuovaradice(nodifiglio(0))
                 nodifiglio.RemoveAt(0)
 
@@ -589,8 +583,7 @@ Public Class FrmStatoFt
             righe.Add(elementi)
         Next
 
-        Dim flag As Boolean = fatture_a_csv(righe)
-        If flag = False Then
+        If Not fatture_a_csv(righe) Then
             MsgBox("Il processo è già in corso", MsgBoxStyle.Exclamation, "Export fatture passive")
         End If
 
@@ -603,7 +596,7 @@ Public Class FrmStatoFt
             Me.BackgroundWorker1.RunWorkerAsync(args)
             BackgroundWorker1.WorkerReportsProgress = True
             Dim vbarra As New FrmProgressBar
-            vbarra.max = args.ToArray.Length
+            vbarra.max = args.Count
             vbarra.BackgroundWorker1 = BackgroundWorker1
             vbarra.ShowDialog()
         End If
@@ -665,7 +658,7 @@ Public Class FrmStatoFt
             lista_uid.Add(UID_data(0))
             lista_data.Add(UID_data(1))
         Next
-        For numero_UID = 0 To lista_uid.ToArray.Length - 1
+        For numero_UID = 0 To lista_uid.Count - 1
             Dim v_uid As String = lista_uid(numero_UID)
             Dim Data_ricezione As String = lista_data(numero_UID)
             Dim xml() As String = UID_a_xml(v_uid)
@@ -682,8 +675,6 @@ Public Class FrmStatoFt
     End Sub
 
     Private Function UID_a_xml(UID As String) As String()
-
-        Dim ua As String
 
         Dim v_ft_xml As WsFat.objFile = proxy.getFatturaByUid(UID, True)
 

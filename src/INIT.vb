@@ -235,7 +235,6 @@ Public Class INIT
         My.Settings.config = builder.ToString
         My.Settings.Save()
 
-        Dim [lib] As New List(Of List(Of String))
         Dim doc As XmlDocument = New XmlDocument()
         doc.XmlResolver = Nothing
         doc.LoadXml(My.Settings.config)
@@ -245,7 +244,6 @@ Public Class INIT
         Next child
     End Sub
     Sub leggi()
-        Dim [lib] As List(Of String)
         Dim doc As XmlDocument = New XmlDocument()
         doc.XmlResolver = Nothing
         doc.LoadXml(My.Settings.config)
