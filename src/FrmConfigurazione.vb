@@ -147,6 +147,7 @@ Public Class FrmConfigurazione
         End Try
 
         v_azienda = ProdTextBox.Text
+        v_pathcomune = PathLabel.Text
         ' Only this derived value is trimmed: "ABC " gives "wsABC-", while v_azienda keeps the
         ' space.
         ws_azienda = "ws" & v_azienda.trim & "-"

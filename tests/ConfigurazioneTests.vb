@@ -14,19 +14,29 @@ Public Class ConfigurazioneTests
         Next
         File.Delete(Path.Combine(Application.LocalUserAppDataPath, "configurazione.txt"))
         FatElettronica.My.MySettings.Default.config = ""
+        v_pathcomune = Nothing
         Ui.Run(Sub()
+                   ' A first start, with no configurazione.txt, opens the configuration from the main window.
                    Dim frm = FatElettronica.My.MyProject.Forms.FrmConfigurazione
-                   frm.Show()
-                   frm.ProdTextBox.Text = "ACME"
-                   frm.PathLabel.Text = Comune
-                   frm.DataGridView1.Rows.Add("ACME S.r.l.", "01234567890", "AcmeProva2026")
-                   frm.DataGridView1.Rows.Add("Beta", "11111111111", "x", Beta)
-                   ' A number with a space is kept as typed.
-                   frm.DataGridView1.Rows.Add("Gamma", "333 33", "z", Beta)
-                   ' A row with no company name is skipped.
-                   frm.DataGridView1.Rows.Add(Nothing, "22222222222", "y")
-                   frm.BtConferma.PerformClick()
-                   Assert.True(frm.IsDisposed)
+                   AddHandler frm.Shown, Sub()
+                                             frm.ProdTextBox.Text = "ACME"
+                                             frm.PathLabel.Text = Comune
+                                             frm.DataGridView1.Rows.Add("ACME S.r.l.", "01234567890", "AcmeProva2026")
+                                             frm.DataGridView1.Rows.Add("Beta", "11111111111", "x", Beta)
+                                             ' A number with a space is kept as typed.
+                                             frm.DataGridView1.Rows.Add("Gamma", "333 33", "z", Beta)
+                                             ' A row with no company name is skipped.
+                                             frm.DataGridView1.Rows.Add(Nothing, "22222222222", "y")
+                                             frm.BtConferma.PerformClick()
+                                         End Sub
+                   Dim menu = FatElettronica.My.MyProject.Forms.FrmMenu
+                   Using msg As New Risponditore
+                       menu.Show()
+                   End Using
+                   Assert.False(frm.Visible)
+                   ' The account with no folder of its own connects to the common one, without a restart.
+                   Assert.Equal(Comune, CType(menu.ConnettiToolStripMenuItem.DropDownItems(0).Tag, utente_psw).path)
+                   frm.Dispose()
                    Dim riaperto = FatElettronica.My.MyProject.Forms.FrmConfigurazione
                    riaperto.Show()
                    Assert.Equal("333 33", riaperto.DataGridView1.Rows(2).Cells(1).Value)
